@@ -97,83 +97,83 @@ ComPortStatus0:
                 Str_2 = "&H" & Mid(Comm_Str, 41, 2)
                 ' Val reads the "&H" prefix as hexadecimal, and Str$ puts a leading space before
                 ' each non-negative number. For example "0C" and "1E" give " 12: 30".
-                DateTimePicker5.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker5.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 3, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 43, 2)
-                DateTimePicker6.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker6.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 5, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 45, 2)
-                DateTimePicker7.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker7.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 7, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 47, 2)
-                DateTimePicker8.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker8.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 9, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 49, 2)
-                DateTimePicker9.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker9.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 11, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 51, 2)
-                DateTimePicker10.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker10.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 13, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 53, 2)
-                DateTimePicker11.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker11.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 15, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 55, 2)
-                DateTimePicker12.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker12.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 17, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 57, 2)
-                DateTimePicker13.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker13.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 19, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 59, 2)
-                DateTimePicker14.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker14.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 81, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 121, 2)
-                DateTimePicker15.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker15.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 83, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 123, 2)
-                DateTimePicker16.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker16.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 85, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 125, 2)
-                DateTimePicker17.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker17.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 87, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 127, 2)
-                DateTimePicker18.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker18.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 89, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 129, 2)
-                DateTimePicker19.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker19.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 91, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 131, 2)
-                DateTimePicker20.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker20.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 93, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 133, 2)
-                DateTimePicker21.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker21.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 95, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 135, 2)
-                DateTimePicker22.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker22.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 97, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 137, 2)
-                DateTimePicker23.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker23.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 99, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 139, 2)
-                DateTimePicker24.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker24.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
             End If
 
@@ -184,84 +184,84 @@ ComPortStatus0:
                 ' Timers 11–20 use the second half of each 40-char block: chars 21–40 with 61–80,
                 ' then 101–120 with 141–160. Timer 11 therefore starts at chars 21 and 61.
                 Str_2 = "&H" & Mid(Comm_Str, 61, 2)
-                DateTimePicker5.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker5.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 23, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 63, 2)
-                DateTimePicker6.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker6.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 25, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 65, 2)
-                DateTimePicker7.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker7.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 27, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 67, 2)
-                DateTimePicker8.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker8.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 29, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 69, 2)
-                DateTimePicker9.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker9.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 31, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 71, 2)
-                DateTimePicker10.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker10.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 33, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 73, 2)
-                DateTimePicker11.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker11.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 35, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 75, 2)
-                DateTimePicker12.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker12.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 37, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 77, 2)
-                DateTimePicker13.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker13.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 39, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 79, 2)
-                DateTimePicker14.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker14.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
 
                 Str_1 = "&H" & Mid(Comm_Str, 101, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 141, 2)
-                DateTimePicker15.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker15.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 103, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 143, 2)
-                DateTimePicker16.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker16.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 105, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 145, 2)
-                DateTimePicker17.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker17.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 107, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 147, 2)
-                DateTimePicker18.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker18.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 109, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 149, 2)
-                DateTimePicker19.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker19.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 111, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 151, 2)
-                DateTimePicker20.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker20.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 113, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 153, 2)
-                DateTimePicker21.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker21.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 115, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 155, 2)
-                DateTimePicker22.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker22.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 117, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 157, 2)
-                DateTimePicker23.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker23.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
                 Str_1 = "&H" & Mid(Comm_Str, 119, 2)
                 Str_2 = "&H" & Mid(Comm_Str, 159, 2)
-                DateTimePicker24.Text = Str$(Val(Str_1)) & ":" & Str$(Val(Str_2))
+                DateTimePicker24.Value = Date.Parse(Str$(Val(Str_1)) & ":" & Str$(Val(Str_2)))
 
             End If
 

@@ -34,19 +34,19 @@ Partial Public Class Aqua1
             ' dusk start the hour at 7 and minute at 11, and the end times follow the same pattern
             ' from 13.
             Str_2 = "&H" & Mid(Comm_Str, 9, 2)
-            DateTimePicker25.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker25.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             'конец рассвета
             Str_1 = "&H" & Mid(Comm_Str, 13, 2)
             Str_2 = "&H" & Mid(Comm_Str, 17, 2)
-            DateTimePicker26.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker26.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             'начало заката
             Str_1 = "&H" & Mid(Comm_Str, 7, 2)
             Str_2 = "&H" & Mid(Comm_Str, 11, 2)
-            DateTimePicker27.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker27.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             'конец заката
             Str_1 = "&H" & Mid(Comm_Str, 15, 2)
             Str_2 = "&H" & Mid(Comm_Str, 19, 2)
-            DateTimePicker28.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker28.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             'восход
             Str_1 = Mid(Comm_Str, 21, 2)
             Str_2 = Mid(Comm_Str, 23, 2)

@@ -414,7 +414,7 @@ L2:
         TabControl1_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click, ToolStripMenuItem9.Click
         Form3.Show()
         Form3.Activate()
     End Sub

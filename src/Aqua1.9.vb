@@ -28,16 +28,16 @@ L0:
             Str_2 = "&H" & Mid$(Comm_Str, 9, 2)
             ' Val parses the "&H" prefix as hex. For example, "0E" and "1E" give 14 and 30, and
             ' Str adds a leading space to each.
-            DateTimePicker1.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker1.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             Str_1 = "&H" & Mid$(Comm_Str, 3, 2)
             Str_2 = "&H" & Mid$(Comm_Str, 11, 2)
-            DateTimePicker2.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker2.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             Str_1 = "&H" & Mid$(Comm_Str, 5, 2)
             Str_2 = "&H" & Mid$(Comm_Str, 13, 2)
-            DateTimePicker3.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker3.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             Str_1 = "&H" & Mid$(Comm_Str, 7, 2)
             Str_2 = "&H" & Mid$(Comm_Str, 15, 2)
-            DateTimePicker4.Text = Str(Val(Str_1)) & ":" & Str(Val(Str_2))
+            DateTimePicker4.Value = Date.Parse(Str(Val(Str_1)) & ":" & Str(Val(Str_2)))
             '*************1 wl ustawienie
             Str_1 = Mid$(Comm_Str, 17, 2)
             Str_2 = Mid$(Comm_Str, 19, 2)
