@@ -89,9 +89,10 @@ Module Harness
         Reader.Start()
     End Sub
 
-    Function Device_id() As Integer
-        Return Device_process.Id
-    End Function
+    ' Stops or continues the stand-in (kill -STOP / -CONT), as a controller that falls silent.
+    Sub Signal_device(ByVal Signal As String)
+        Process.Start("kill", "-" & Signal & " " & Device_process.Id).WaitForExit()
+    End Sub
 
     Sub Kill_device()
         Dim Pid_file As String = Path.Combine(Folder, "device.pid")
@@ -262,12 +263,13 @@ Module Harness
         Return Nothing
     End Function
 
-    ' Answers an open message box (its text is returned) or file dialog (its title is returned).
+    ' Answers an open message box (its text is returned) or file dialog (its title is returned);
+    ' DialogResult.None leaves the message box open.
     Function Close_message(ByVal Answer As DialogResult) As String
         For Each F As Form In Application.OpenForms
             If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible Then
                 Dim Field As Reflection.FieldInfo = F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                F.DialogResult = Answer
+                If Answer <> DialogResult.None Then F.DialogResult = Answer
                 Return CStr(Field.GetValue(F))
             End If
             If F.GetType().Name = "DialogForm" AndAlso F.Visible Then

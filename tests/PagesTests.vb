@@ -240,6 +240,23 @@ Public Module PagesTests
         Check("True True 20 False 200", UI(Function() Form.CheckBox5.Checked & " " & Form.NumericUpDown2.Enabled & " " & Form.NumericUpDown2.Value & " " & Form.CheckBox2.Checked & " " & Form.NumericUpDown75.Value))
     End Sub
 
+    ' A send that gets no answer asks to retry; Yes sends the block again once the controller
+    ' answers.
+    Public Sub Send_without_answer_asks_and_retries()
+        Start_device(Image(&H208, "0100000000000000000001" & "0A0001001607050102"))
+        Start_program()
+        Open_port()
+        UI(Sub() Show_tab(7))
+        Signal_device("STOP")
+        Dim Result As IAsyncResult = Begin(Sub() Form.Button1.PerformClick())
+        Check("Ошибка при отправке данных. Повторить?", Next_message(Result, DialogResult.None))
+        Signal_device("CONT")
+        Next_message(Result, DialogResult.Yes)
+        Check(Nothing, Next_message(Result), "second question")
+        Check(2, Requests().FindAll(Function(L) L.StartsWith("W140208")).Count, "frames sent")
+        Check(True, Requests().Exists(Function(L) L.StartsWith("W020230")), "offsets sent")
+    End Sub
+
     ' The toolbar's refresh reads the page that is showing.
     Public Sub Refresh_reads_the_current_page()
         Start_device(Image())

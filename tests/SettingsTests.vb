@@ -5,7 +5,8 @@ Public Module SettingsTests
         Return UI(Function() CType(Application.OpenForms("Form3"), AquaControl2007.Form3))
     End Function
 
-    ' Form3 saves "open the port at start" and COM1; the next start opens COM1 by itself.
+    ' Form3 saves "open the port at start", COM1 and "sync the clock at start"; the next start
+    ' opens COM1 and sets the controller's clock by itself.
     Public Sub Saved_settings_open_the_port_at_the_next_start()
         Start_device(Image())
         Start_program()
@@ -15,15 +16,17 @@ Public Module SettingsTests
         UI(Sub()
                Settings.CheckBox2.Checked = True
                Settings.RadioButton1.Checked = True
+               Settings.CheckBox4.Checked = True
                Settings.Button1.PerformClick()
            End Sub)
-        Check("011000000000 10", Read_cfg())
+        Check("011000000001 10", Read_cfg())
         Exit_program()
 
         Start_program()
         Pause(2000)
         Check(" COM1 Open", UI(Function() Form.StatusLabel2.Text))
         Check("COM1", UI(Function() Form.ToolStripComboBox1.Text))
+        Check(True, Requests().Exists(Function(L) L.StartsWith("clock ")), "clock set")
     End Sub
 
     ' With "start minimised to the tray" saved, the next start shows only the tray icon.
@@ -79,6 +82,19 @@ Public Module SettingsTests
         Start_program()
         Check(3D, UI(Function() Form.NumericUpDown8.Value))
         Check(3000, UI(Function() Form.Timer5.Interval))
+    End Sub
+
+    ' Closing the window exits as Button6 does.
+    Public Sub Closing_the_window_exits_like_the_exit_button()
+        Write_cfg(4)
+        Start_device(Image())
+        Start_program()
+        Open_port()
+        Dim Result As IAsyncResult = Begin(Sub() Form.Close())
+        Check("Сохранить изменения в энергонезависимой памяти микроконтроллера?", Next_message(Result, DialogResult.Yes))
+        Check(True, Program_ended(), "ended")
+        Check(True, Requests().Contains("EQ"), "EQ sent")
+        Check("000000000000 4", Read_cfg())
     End Sub
 
     ' With flag 1 set, exit saves to the controller's memory without asking.

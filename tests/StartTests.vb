@@ -19,7 +19,7 @@ Public Module StartTests
         Check("Невозможно открыть порт COM2|", Answering(Sub() Form.ToolStripComboBox1.SelectedIndex = 1, DialogResult.OK))
         Check(" COM-port CLOSE", UI(Function() Form.StatusLabel2.Text))
 
-        Process.Start("kill", "-STOP " & Device_id()).WaitForExit()
+        Signal_device("STOP")
         Check("Микроконтроллер не ответил.|", Answering(Sub() Form.ToolStripComboBox1.SelectedIndex = 0, DialogResult.OK))
         Check(False, UI(Function() Form.SerialPort1.IsOpen), "port open")
         Check(" COM-port CLOSE", UI(Function() Form.StatusLabel2.Text))
