@@ -53,6 +53,31 @@ Public Module SensorsTests
         Poke(&H2C4, "E803")
         UI(Sub() Click_on(Form.TabPage1))
         Check("True Авария: PH-1", UI(Function() Form.ToolStripStatusLabel2.Visible & " " & Form.ToolStripStatusLabel2.Text))
+
+        ' In the tray, a rising alarm shows one balloon; one that goes on shows no more.
+        UI(Sub() Form.Button18.PerformClick())
+        Poke(&H2B4, "1801")
+        UI(Sub() Click_on(Form.TabPage1))
+        Check(Nothing, Balloon(), "balloon while the alarm goes on")
+        Poke(&H2B4, "FA00")
+        Poke(&H2C4, "C102")
+        UI(Sub() Click_on(Form.TabPage1))
+        Poke(&H2B4, "1801")
+        UI(Sub() Click_on(Form.TabPage1))
+        Check("Авария: Т1", Balloon(), "balloon")
     End Sub
+
+    ' The text of the tray icon's balloon, which is then closed; Nothing when none shows.
+    Function Balloon() As String
+        Return UI(Function()
+                      For Each F As Form In Application.OpenForms
+                          If F.GetType().Name = "BalloonWindow" AndAlso F.Visible Then
+                              F.Close()
+                              Return F.Text
+                          End If
+                      Next
+                      Return Nothing
+                  End Function)
+    End Function
 
 End Module

@@ -12,12 +12,26 @@ Public Module StartTests
         Check(True, UI(Function() Form.Button2.Enabled), "time sync enabled")
     End Sub
 
-    ' A port with nothing behind it cannot open; a controller that stays silent closes it again.
+    ' A port with nothing behind it cannot open; a device of another kind (here one that echoes)
+    ' and a controller that stays silent close it again.
     Public Sub Port_closes_without_an_answering_controller()
         Start_device(Image())
         Start_program()
         Check("Невозможно открыть порт COM2|", Answering(Sub() Form.ToolStripComboBox1.SelectedIndex = 1, DialogResult.OK))
         Check(" COM-port CLOSE", UI(Function() Form.StatusLabel2.Text))
+
+        Dim Other As Integer = Controller.Controller.Open_line("COM3")
+        Dim Echo As New Threading.Thread(Sub()
+                                             Dim Buffer(255) As Byte
+                                             Do
+                                                 Dim n As Integer = Controller.Controller.read(Other, Buffer, New IntPtr(Buffer.Length)).ToInt32()
+                                                 If n > 0 Then Controller.Controller.write(Other, Buffer, New IntPtr(n)) Else Pause(20)
+                                             Loop
+                                         End Sub)
+        Echo.IsBackground = True
+        Echo.Start()
+        Check("Микроконтроллер не ответил|", Answering(Sub() Form.ToolStripComboBox1.SelectedIndex = 2, DialogResult.OK))
+        Check(False, UI(Function() Form.SerialPort1.IsOpen), "port open")
 
         Signal_device("STOP")
         Check("Микроконтроллер не ответил.|", Answering(Sub() Form.ToolStripComboBox1.SelectedIndex = 0, DialogResult.OK))

@@ -10,7 +10,7 @@
 '   ZQ                  no answer
 '   anything else       Unknown command
 ' Each request is printed on standard output. Usage: mono Controller.exe <image.hex> <COMn>
-Module Controller
+Public Module Controller
 
     Const O_RDWR As Integer = 2
     Const O_NOCTTY As Integer = &H100
@@ -43,33 +43,15 @@ Module Controller
     Dim Clock As Date
 
     Sub Main(ByVal args() As String)
-        Dim Master, Slave, n As Integer
-        Dim Termios(255) As Byte
+        Dim Master, n As Integer
         Dim Buffer(255) As Byte
         Dim Line As String = ""
         Dim Reply As String
 
         Image_name = args(0)
         Load_image()
-
-        Master = posix_openpt(O_RDWR Or O_NOCTTY)
-        If Master < 0 OrElse grantpt(Master) <> 0 OrElse unlockpt(Master) <> 0 Then
-            Console.Error.WriteLine("no pseudo-terminal")
-            Environment.Exit(1)
-        End If
-        Dim Slave_name As String = Marshal.PtrToStringAnsi(ptsname(Master))
-        ' Holding the far end open keeps the line up while the program closes and reopens it.
-        Slave = open(Slave_name, O_RDWR Or O_NOCTTY)
-        tcgetattr(Slave, Termios)
-        cfmakeraw(Termios)
-        tcsetattr(Slave, 0, Termios)
-
-        File.Delete(args(1))
-        If symlink(Slave_name, args(1)) <> 0 Then
-            Console.Error.WriteLine("cannot link " & args(1))
-            Environment.Exit(1)
-        End If
-        Console.WriteLine("ready " & Slave_name)
+        Master = Open_line(args(1))
+        Console.WriteLine("ready")
 
         Do
             n = read(Master, Buffer, New IntPtr(Buffer.Length)).ToInt32()
@@ -92,6 +74,30 @@ Module Controller
             Next
         Loop
     End Sub
+
+    ' Opens a pseudo-terminal in raw mode, links its far end as Link and returns its near end.
+    Function Open_line(ByVal Link As String) As Integer
+        Dim Master, Slave As Integer
+        Dim Termios(255) As Byte
+        Master = posix_openpt(O_RDWR Or O_NOCTTY)
+        If Master < 0 OrElse grantpt(Master) <> 0 OrElse unlockpt(Master) <> 0 Then
+            Console.Error.WriteLine("no pseudo-terminal")
+            Environment.Exit(1)
+        End If
+        Dim Slave_name As String = Marshal.PtrToStringAnsi(ptsname(Master))
+        ' Holding the far end open keeps the line up while the program closes and reopens it.
+        Slave = open(Slave_name, O_RDWR Or O_NOCTTY)
+        tcgetattr(Slave, Termios)
+        cfmakeraw(Termios)
+        tcsetattr(Slave, 0, Termios)
+
+        File.Delete(Link)
+        If symlink(Slave_name, Link) <> 0 Then
+            Console.Error.WriteLine("cannot link " & Link)
+            Environment.Exit(1)
+        End If
+        Return Master
+    End Function
 
     Function Answer(ByVal Line As String) As String
         Dim Count, Address, i As Integer
