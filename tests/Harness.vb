@@ -300,6 +300,15 @@ Module Harness
         Threading.Thread.Sleep(Milliseconds)
     End Sub
 
+    ' Checks a value that a timer of the program brings, waiting up to ten seconds for it.
+    Sub Check_soon(ByVal Expected As Object, ByVal Actual As Func(Of Object), Optional ByVal What As String = "")
+        Dim Deadline As Date = Now.AddSeconds(10)
+        Do Until Object.Equals(Expected, UI(Actual)) Or Now > Deadline
+            Pause(100)
+        Loop
+        Check(Expected, UI(Actual), What)
+    End Sub
+
     Sub Check(ByVal Expected As Object, ByVal Actual As Object, Optional ByVal What As String = "")
         If Not Object.Equals(Expected, Actual) Then Throw New Exception(What & " expected <" & CStr(Expected) & "> but was <" & CStr(Actual) & ">")
     End Sub

@@ -191,13 +191,11 @@ Public Module PagesTests
         Open_port()
         UI(Sub() Show_tab(6))
         Check("100 0", UI(Function() Form.TextBox4.Text & " " & Form.TextBox5.Text))
-        Pause(1500)
-        Check("8", UI(Function() Form.TextBox1.Text), "live value 1")
+        Check_soon("8", Function() Form.TextBox1.Text, "live value 1")
         UI(Sub() Form.Button3.PerformClick())
         Check(True, UI(Function() Form.TextBox2.Visible), "second value shown")
         Poke(&H1D6, "F401")
-        Pause(1500)
-        Check("5", UI(Function() Form.TextBox2.Text), "live value 2")
+        Check_soon("5", Function() Form.TextBox2.Text, "live value 2")
         UI(Sub()
                Form.TextBox6.Text = "7"
                Form.TextBox7.Text = "4"

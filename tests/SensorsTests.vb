@@ -22,8 +22,9 @@ Public Module SensorsTests
         Check("True Зарядка", UI(Function() Form.Label170.Visible & " " & Form.Label170.Text))
 
         Poke(&H2B4, "1401")
-        Pause(2500)
-        Check("27,6", UI(Function() Form.TextBox10.Text), "after Timer5")
+        Dim Poked As Date = Now
+        Check_soon("27,6", Function() Form.TextBox10.Text, "after Timer5")
+        Check(True, Now < Poked.AddSeconds(4), "refreshed within the period")
     End Sub
 
     ' Line 3 by hand: the line byte goes to 02CC and the next DQ shows it back.

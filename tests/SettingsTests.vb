@@ -23,8 +23,7 @@ Public Module SettingsTests
         Exit_program()
 
         Start_program()
-        Pause(2000)
-        Check(" COM1 Open", UI(Function() Form.StatusLabel2.Text))
+        Check_soon(" COM1 Open", Function() Form.StatusLabel2.Text)
         Check("COM1", UI(Function() Form.ToolStripComboBox1.Text))
         Check(True, Requests().Exists(Function(L) L.StartsWith("clock ")), "clock set")
     End Sub
@@ -41,9 +40,8 @@ Public Module SettingsTests
         Exit_program()
 
         Start_program()
-        Pause(1500)
         Check(True, UI(Function() Form.NotifyIcon1.Visible), "tray icon")
-        Check(False, UI(Function() Form.Visible), "form shown")
+        Check_soon(False, Function() Form.Visible, "form shown")
     End Sub
 
     ' Form3 shows what the file holds; Cancel closes it without writing.
