@@ -4,7 +4,7 @@ Partial Public Class Aqua1
     Private Sub Timer()
         ' Any runtime error jumps straight to Label1, such as a failed serial read or a decoded
         ' value outside a control's range. Controls already filled keep their new values and the
-        ' rest keep their old ones.
+        ' rest keep their old ones, and the status shows Error.
         On Error GoTo Label1
 
         StatusLabel1.Text = "Wait..."
@@ -585,11 +585,12 @@ ComPortStatus1:
         End If
 
 
-' Execution reaches here on success, when the port is closed, and after any error, so the wait
-' cursor is reset in each of these cases.
-Label1:
         Me.Cursor = Cursors.Default
         StatusLabel1.Text = "Ready"
+        Exit Sub
+Label1:
+        Me.Cursor = Cursors.Default
+        StatusLabel1.Text = "Error"
 
     End Sub
 

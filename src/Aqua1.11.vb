@@ -7,7 +7,7 @@ Partial Public Class Aqua1
     ''' </summary>
     Private Sub Pwm()
         ' Any error, including a ReadLine timeout when one is set, jumps to ex. The fields already
-        ' filled stay filled, and no message is shown.
+        ' filled stay filled, and the status shows Error.
         On Error GoTo ex
         If SerialPort1.IsOpen Then
             StatusLabel1.Text = "Wait..."
@@ -101,10 +101,12 @@ Partial Public Class Aqua1
             NumericUpDown88.Value = Val("&H" & Mid(Comm_Str, 19, 2))
 
         End If
-' Success also falls through to here, so the cursor and status are reset on every path.
-ex:
         Cursor = Cursors.Default
         StatusLabel1.Text = "Ready"
+        Exit Sub
+ex:
+        Cursor = Cursors.Default
+        StatusLabel1.Text = "Error"
     End Sub
 
     ''' <summary>
@@ -383,6 +385,7 @@ er:
         Dim saver As DialogResult
         saver = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo)
         If DialogResult.Yes = saver Then
+            On Error GoTo -1
             GoTo Loop1
         End If
 
@@ -561,6 +564,7 @@ er:
         Dim saver As DialogResult
         saver = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo)
         If DialogResult.Yes = saver Then
+            On Error GoTo -1
             GoTo Loop1
         End If
 

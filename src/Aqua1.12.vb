@@ -11,9 +11,8 @@ Partial Public Class Aqua1
 ' confirmed.
 start:
         On Error GoTo error_
-        ' A closed port exits before the cursor or status label change, so nothing needs
-        ' restoring.
-        If (SerialPort1.IsOpen = False) Then MsgBox("Порт закрыт.") : Exit Sub
+        ' A closed port exits here, on a retry too, so the cursor is restored first.
+        If (SerialPort1.IsOpen = False) Then MsgBox("Порт закрыт.") : Me.Cursor = System.Windows.Forms.Cursors.Default : Exit Sub
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         StatusLabel1.Text = "Wait..."
         ' Stale bytes are dropped so that the ReadLine below sees only the reply to this frame.
@@ -129,6 +128,7 @@ error_:
         Dim result As DialogResult = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", _
     MessageBoxButtons.YesNo)
         If DialogResult.Yes = result Then
+            On Error GoTo -1
             GoTo start
         End If
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -141,7 +141,7 @@ error_:
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 start:
         On Error GoTo error_
-        If (SerialPort1.IsOpen = False) Then MsgBox("Порт закрыт.") : Exit Sub
+        If (SerialPort1.IsOpen = False) Then MsgBox("Порт закрыт.") : Me.Cursor = System.Windows.Forms.Cursors.Default : Exit Sub
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         StatusLabel1.Text = "Wait..."
         Wait(200)
@@ -246,6 +246,7 @@ error_:
         Dim result As DialogResult = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", _
     MessageBoxButtons.YesNo)
         If DialogResult.Yes = result Then
+            On Error GoTo -1
             GoTo start
         End If
         Me.Cursor = System.Windows.Forms.Cursors.Default

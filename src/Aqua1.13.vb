@@ -13,6 +13,7 @@ Partial Public Class Aqua1
         ' still caught here.
         If Not SerialPort1.IsOpen Then
             MsgBox("Порт закрыт.")
+            Cursor = Cursors.Default
             Exit Sub
         End If
         Cursor = Cursors.WaitCursor
@@ -723,6 +724,7 @@ Partial Public Class Aqua1
         ' Blocks the device has already acknowledged are written again. The wait cursor stays on
         ' while this prompt is open.
         If DialogResult.Yes = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo) Then
+            On Error GoTo -1
             GoTo 1
         End If
         ' The cursor is restored here only when the user declines the retry. On a retry it is set

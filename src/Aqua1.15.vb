@@ -42,6 +42,7 @@ L1:
 
         If SerialPort1.IsOpen = False Then
             MsgBox("Порт закрыт.")
+            Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -77,6 +78,7 @@ L2:
         StatusLabel1.Text = "Ready"
         Dim Result As DialogResult = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo)
 
+        On Error GoTo -1
         If System.Windows.Forms.DialogResult.Yes = Result Then GoTo L1
 
         Cursor = Cursors.Default
@@ -219,6 +221,7 @@ L2:
         StatusLabel1.Text = "Ready"
         Dim Result As DialogResult = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo)
 
+        On Error GoTo -1
         If System.Windows.Forms.DialogResult.Yes = Result Then GoTo L1
 
         Cursor = Cursors.Default

@@ -5,8 +5,9 @@ Partial Public Class Aqua1
         TabControl1_Click(sender, e)
     End Sub
 
-    Private Sub Aqua1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Button6_Click(sender, e)
+    Private Sub Aqua1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Button6 ends the program itself, or keeps the window open when the user cancels.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then e.Cancel = True : Button6_Click(sender, e)
     End Sub
 
     Private Sub Aqua1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -68,7 +69,7 @@ re_sync_time: 'синхронизация времени микроконтро�
 
         If SerialPort1.IsOpen = False Then
             MsgBox("Порт закрыт.")
-
+            Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -119,6 +120,7 @@ resync:
 
             If resp = DialogResult.Yes Then
 
+                On Error GoTo -1
                 GoTo re_sync_time
 
             End If

@@ -68,6 +68,7 @@ L1:
         On Error GoTo L2
         If SerialPort1.IsOpen = False Then
             MsgBox("Порт закрыт.")
+            Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -152,6 +153,7 @@ L2:
 
         ' L1 sits above On Error, so Yes repeats everything, including the port check and the
         ' handler setup.
+        On Error GoTo -1
         If System.Windows.Forms.DialogResult.Yes = Result Then GoTo L1
         Cursor = Cursors.Default
     End Sub
@@ -274,6 +276,7 @@ L1:
 
         If SerialPort1.IsOpen = False Then
             MsgBox("Порт закрыт.")
+            Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -380,6 +383,7 @@ L2:
         Dim Result As DialogResult = MessageBox.Show("Ошибка при отправке данных. Повторить?", "Save Settings", MessageBoxButtons.YesNo)
 
         ' Yes jumps above On Error, so the whole write, including the first frame, is sent again.
+        On Error GoTo -1
         If System.Windows.Forms.DialogResult.Yes = Result Then GoTo L1
 
         Cursor = Cursors.Default
@@ -563,6 +567,8 @@ L1:
             Button2.Enabled = True
         Else
             SerialPort1.Close()
+            Button2.Enabled = False
+            StatusLabel2.Text = " COM-port CLOSE"
             MsgBox("Микроконтроллер не ответил")
             Exit Sub
         End If

@@ -10,8 +10,8 @@ Partial Public Class Aqua1
         If SerialPort1.IsOpen = True Then
             Me.Cursor = Cursors.WaitCursor
             StatusLabel1.Text = "Wait..."
-            ' Timer3 stays off for the whole exchange. It is turned back on only after both
-            ' constants are read, so after an error it stays off and the status keeps "Wait...".
+            ' Timer3 stays off for the whole exchange. It is turned back on after both constants
+            ' are read, or at L2 after an error.
             Timer3.Enabled = False
             Wait(200)
 
@@ -71,6 +71,8 @@ L1:
 L2:
         MsgBox("Ошибка передачи данных")
         Me.Cursor = Cursors.Default
+        StatusLabel1.Text = "Ready"
+        Timer3.Enabled = True
 
     End Sub
     ''' <summary>

@@ -6,7 +6,7 @@ Partial Public Class Aqua1
     ''' from 1 to 8, uses NumericUpDown(7+2n) and NumericUpDown(8+2n) for its two temperatures,
     ''' CheckBox(23+n) for its flag and NumericUpDown(24+n) for its byte value. It then asks for the
     ''' channel count and disables the channels beyond it. Any error in the body, such as a ReadLine
-    ''' timeout or a value a control rejects, jumps to L1 and skips everything after it.
+    ''' timeout or a value a control rejects, jumps to L1, skips everything after it and shows the error.
     ''' </summary>
     Private Sub Termostat()
         'Termostat
@@ -373,12 +373,15 @@ Partial Public Class Aqua1
             StatusLabel1.Text = "Ready"
 
         End If
+        Exit Sub
 L1:
+        Cursor = Cursors.Default
+        StatusLabel1.Text = "Error"
     End Sub
 
     ''' <summary>
-    ''' Reads the pH and redox limits with one command. Here the cursor and status reset sit after
-    ''' L1, so they run after a normal read, after an error, and when the port is closed.
+    ''' Reads the pH and redox limits with one command. An error jumps to L1, which restores the
+    ''' cursor and shows the error.
     ''' </summary>
     Private Sub PH_Redox()
         'PH_Redox
@@ -532,11 +535,12 @@ L1:
             Str_1 = "&H" & Str_2
             NumericUpDown37.Value = Val(Str_1)
         End If
-' This point is reached both after a normal read and on any error, so the cursor and status are
-' restored in every case.
-L1:
         Cursor = Cursors.Default
         StatusLabel1.Text = "Ready"
+        Exit Sub
+L1:
+        Cursor = Cursors.Default
+        StatusLabel1.Text = "Error"
     End Sub
 
 End Class

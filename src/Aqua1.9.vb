@@ -5,7 +5,7 @@ Partial Public Class Aqua1
     Private Sub Sec_timer()
         ' Any run-time error, such as a read timeout or a value outside a control's range, jumps
         ' to L2. Fields already filled keep their new values, and the fields after the failing
-        ' line keep their old ones.
+        ' line keep their old ones; the status shows Error.
         On Error GoTo L2
         If SerialPort1.IsOpen = True Then
             StatusLabel1.Text = "Wait..."
@@ -129,10 +129,11 @@ L1:
             Str_1 = "&H" & Str_2
             NumericUpDown70.Value = Val(Str_1)
         End If
-' This runs after success, after an error, and also when the port is closed, so the cursor and
-' status are always reset.
-L2:
         Cursor = Cursors.Default
         StatusLabel1.Text = "Ready"
+        Exit Sub
+L2:
+        Cursor = Cursors.Default
+        StatusLabel1.Text = "Error"
     End Sub
 End Class

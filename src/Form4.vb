@@ -74,6 +74,7 @@ Public Class Form4
 
 55:     Cursor = Cursors.Default
         Dim res = MessageBox.Show(("Ошибка при чтении данных. Повторить?"), "Open logfile", MessageBoxButtons.YesNo)
+        On Error GoTo -1
         If res = DialogResult.Yes Then GoTo 44 Else Exit Sub
     End Sub
 

@@ -9,7 +9,7 @@ Public Class Form6
         Label1.Text = Mid(Now, 12, 8)
         i = i + 1
         ' With one tick per second, the date shows for three ticks and the weekday for three.
-        If i > 3 Then Label2.Text = WeekdayName(Weekday(Today, FirstDayOfWeek.Monday), False, FirstDayOfWeek.System) Else Label2.Text = Today()
+        If i > 3 Then Label2.Text = WeekdayName(Weekday(Today, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday) Else Label2.Text = Today()
         If i > 5 Then i = 0
     End Sub
 End Class

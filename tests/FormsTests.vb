@@ -19,6 +19,9 @@ Public Module FormsTests
         Check("10:05 25 00:00", UI(Function() Log.DataGridView1.Rows(1).Cells(0).Value & " " & Log.DataGridView1.Rows(1).Cells(1).Value & " " & Log.DataGridView1.Rows(2).Cells(0).Value))
         UI(Sub() Log.Button1.PerformClick())
         Check(Nothing, Open_form("Form4"), "log open")
+        Check("Ошибка при чтении данных. Повторить?|Ошибка при чтении данных. Повторить?|", Retry_twice(Sub() Form.ToolStripButton2.PerformClick()))
+        Log = CType(Open_form("Form4"), AquaControl2007.Form4)
+        Check(24, UI(Function() Log.DataGridView1.Rows.Count - If(Log.DataGridView1.AllowUserToAddRows, 1, 0)))
     End Sub
 
     ' Form5 lists the sensors, moves one up and down, saves the order and activates the sensors.
@@ -118,6 +121,9 @@ Public Module FormsTests
         UI(Sub() Form.OpenFileDialog1.FileName = Name)
         Answering(Sub() Form.ToolStripButton9.PerformClick(), DialogResult.OK)
         Check("AB CD 12", Peek(&H10, 1) & " " & Peek(&H1FF, 1) & " " & Peek(&H2CC, 1))
+        Poke(&H10, "00")
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.ToolStripButton9.PerformClick(), DialogResult.OK))
+        Check("AB", Peek(&H10, 1))
     End Sub
 
 End Module

@@ -7,6 +7,8 @@ Module Harness
     Dim Ui_thread As Threading.Thread
     Dim Device_process As Process
     Dim Device_lines As New List(Of String)
+    ' The question a failed send asks, as Retry_twice returns it.
+    Public Const Send_again As String = "Ошибка при отправке данных. Повторить?|"
 
     Function Main(ByVal args() As String) As Integer
         If args.Length = 1 Then Return Run_one(args(0))
@@ -251,6 +253,24 @@ Module Harness
         Return Texts
     End Function
 
+    ' Runs a job while the controller is silent, answering the boxes it opens first: its question
+    ' comes, Yes asks again, and once the controller answers, Yes does the job. Returns the
+    ' questions' texts.
+    Function Retry_twice(ByVal Action As Action, ByVal ParamArray First() As DialogResult) As String
+        Signal_device("STOP")
+        Dim Result As IAsyncResult = Begin(Action)
+        For Each Answer As DialogResult In First
+            Next_message(Result, Answer)
+        Next
+        Dim Texts As String = Next_message(Result, DialogResult.Yes) & "|" & Next_message(Result, DialogResult.None) & "|"
+        Signal_device("CONT")
+        Pause(300)
+        Next_message(Result, DialogResult.Yes)
+        Check(Nothing, Next_message(Result), "third question")
+        Form.EndInvoke(Result)
+        Return Texts
+    End Function
+
     ' Waits for the action to end or a message box to open; answers the box and returns its text.
     Function Next_message(ByVal Result As IAsyncResult, Optional ByVal Answer As DialogResult = DialogResult.Cancel) As String
         Dim Deadline As Date = Now.AddSeconds(60)
@@ -267,7 +287,7 @@ Module Harness
     ' DialogResult.None leaves the message box open.
     Function Close_message(ByVal Answer As DialogResult) As String
         For Each F As Form In Application.OpenForms
-            If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible Then
+            If F.GetType().Name = "MessageBoxForm" AndAlso F.Visible AndAlso F.DialogResult = DialogResult.None Then
                 Dim Field As Reflection.FieldInfo = F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 If Answer <> DialogResult.None Then F.DialogResult = Answer
                 Return CStr(Field.GetValue(F))

@@ -29,6 +29,11 @@ Public Module PagesTests
         UI(Sub() Form.Button8.PerformClick())
         Check("25,5 27,0 True 3", UI(Function() Form.NumericUpDown9.Text & " " & Form.NumericUpDown10.Text & " " & Form.CheckBox24.Checked & " " & Form.NumericUpDown25.Value))
         Check("R3000F2Q,R3000F2Q,R020206Q,R020206Q", String.Join(",", Requests().GetRange(Sent, 4)))
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button9.PerformClick()))
+        ' A read that gets no answer ends with the error shown and the cursor back.
+        Signal_device("STOP")
+        UI(Sub() Form.Button8.PerformClick())
+        Check("Error True", UI(Function() Form.StatusLabel1.Text & " " & (Form.Cursor Is Cursors.Default)))
     End Sub
 
     ' Readings outside a control's range are replaced: temperatures by 10, pH by 4, redox by 1,
@@ -76,6 +81,7 @@ Public Module PagesTests
                Form.Button10.PerformClick()
            End Sub)
         Check("7,25 350 True 8", UI(Function() Form.NumericUpDown55.Text & " " & Form.NumericUpDown51.Value & " " & Form.CheckBox36.Checked & " " & Form.NumericUpDown37.Value))
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button11.PerformClick()))
     End Sub
 
     ' Timers 1-10 and 11-20: Button15 sends the seven blocks of the range shown, Button14 and the
@@ -110,6 +116,10 @@ Public Module PagesTests
         Check("07 06", Peek(&H132, 1) & " " & Peek(&H13C, 1))
         UI(Sub() Form.RadioButton5.Checked = True)
         Check("Таймер 1 07:15", UI(Function() Form.CheckBox40.Text & " " & Form.DateTimePicker5.Text))
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button15.PerformClick()))
+        Signal_device("STOP")
+        UI(Sub() Form.Button14.PerformClick())
+        Check("Error", UI(Function() Form.StatusLabel1.Text))
     End Sub
 
     ' Periodic timers: Button13 sends the schedule and the hourly block, Button12 reads them back.
@@ -138,6 +148,7 @@ Public Module PagesTests
                Form.NumericUpDown63.Value = 0
                Form.Button12.PerformClick()
            End Sub)
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button13.PerformClick()))
         Check("09:45 300 True 5 True 2 10 20", UI(Function() Form.DateTimePicker1.Text & " " & Form.NumericUpDown33.Value & " " & Form.CheckBox32.Checked & " " & Form.NumericUpDown34.Value & " " & Form.CheckBox53.Checked & " " & Form.NumericUpDown71.Value & " " & Form.NumericUpDown63.Value & " " & Form.NumericUpDown67.Value))
     End Sub
 
@@ -159,7 +170,7 @@ Public Module PagesTests
                Form.NumericUpDown83.Value = 25.5D
                Form.NumericUpDown87.Value = 3
            End Sub)
-        Answering(Sub() Form.Button17.PerformClick())
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button17.PerformClick()))
         Check("010008141E000915000F8403", Peek(&H235, 12))
         Check("66FF", Peek(&H243, 1) & Peek(&H245, 1))
         Check("FF00", Peek(&H287, 2))
@@ -202,7 +213,7 @@ Public Module PagesTests
                Form.Button3.PerformClick()
            End Sub)
         Check("100 -100", UI(Function() Form.TextBox8.Text & " " & Form.TextBox9.Text))
-        UI(Sub() Form.Button4.PerformClick())
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button4.PerformClick()))
         Check("64009CFF", Peek(&H1F6, 2) & Peek(&H1FE, 2))
         Check("100 -100  False", UI(Function() Form.TextBox4.Text & " " & Form.TextBox5.Text & " " & Form.TextBox8.Text & " " & Form.TextBox2.Visible))
 
@@ -211,6 +222,10 @@ Public Module PagesTests
         Check("False True", UI(Function() Form.TextBox2.Visible & " " & Form.Button3.Enabled))
         UI(Sub() Form.ComboBox2.SelectedIndex = 2)
         Check("200 10", UI(Function() Form.TextBox4.Text & " " & Form.TextBox5.Text))
+        ' A failed read of the constants leaves the live value polling.
+        Signal_device("STOP")
+        Check("Ошибка передачи данных|", Answering(Sub() Form.ComboBox2.SelectedIndex = 3, DialogResult.OK))
+        Check("Ready True", UI(Function() Form.StatusLabel1.Text & " " & Form.Timer3.Enabled))
     End Sub
 
     ' Controller settings: Button7 reads the block and the offsets, Button1 sends them.
@@ -238,20 +253,16 @@ Public Module PagesTests
         Check("True True 20 False 200", UI(Function() Form.CheckBox5.Checked & " " & Form.NumericUpDown2.Enabled & " " & Form.NumericUpDown2.Value & " " & Form.CheckBox2.Checked & " " & Form.NumericUpDown75.Value))
     End Sub
 
-    ' A send that gets no answer asks to retry; Yes sends the block again once the controller
-    ' answers.
+    ' A send that gets no answer asks to retry; Yes asks again while the controller stays silent,
+    ' and sends the block once it answers.
     Public Sub Send_without_answer_asks_and_retries()
         Start_device(Image(&H208, "0100000000000000000001" & "0A0001001607050102"))
         Start_program()
         Open_port()
         UI(Sub() Show_tab(7))
-        Signal_device("STOP")
-        Dim Result As IAsyncResult = Begin(Sub() Form.Button1.PerformClick())
-        Check("Ошибка при отправке данных. Повторить?", Next_message(Result, DialogResult.None))
-        Signal_device("CONT")
-        Next_message(Result, DialogResult.Yes)
-        Check(Nothing, Next_message(Result), "second question")
-        Check(2, Requests().FindAll(Function(L) L.StartsWith("W140208")).Count, "frames sent")
+        UI(Sub() Form.NumericUpDown2.Value = 20)
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button1.PerformClick()))
+        Check("14", Peek(&H213, 1), "block sent")
         Check(True, Requests().Exists(Function(L) L.StartsWith("W020230")), "offsets sent")
     End Sub
 

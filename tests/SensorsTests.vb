@@ -38,6 +38,8 @@ Public Module SensorsTests
         UI(Sub() Click_on(Form.CheckBox16))
         Check("05", Peek(&H2CC, 1))
         Check("True True", UI(Function() Form.CheckBox16.Checked & " " & Form.CheckBox18.Checked))
+        Check(Send_again & Send_again, Retry_twice(Sub() Click_on(Form.CheckBox17)))
+        Check("07", Peek(&H2CC, 1))
     End Sub
 
     ' A checked reading outside its band raises the alarm; back inside, it clears.

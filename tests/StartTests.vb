@@ -52,6 +52,8 @@ Public Module StartTests
         Dim Sent As Date = Date.ParseExact(Mid(Frame, 2, 12), "ddMMyyHHmmss", Nothing)
         Check(True, Sent >= Before.AddSeconds(-1) And Sent <= Now.AddSeconds(1), "time sent " & Frame)
         Check(True, Requests().Contains("clock " & Sent.ToString("dd.MM.yyyy HH:mm:ss")), "clock set")
+        Check(Send_again & Send_again, Retry_twice(Sub() Form.Button2.PerformClick()))
+        Check("Time Ok", UI(Function() Form.StatusLabel1.Text))
     End Sub
 
     ' Each job that needs the controller says "Порт закрыт." while the port is closed.
