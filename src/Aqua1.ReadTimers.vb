@@ -70,14 +70,14 @@ ComPortStatus0:
             ' exchange is not taken as this reply.
             SerialPort1.DiscardInBuffer()
             SerialPort1.DiscardOutBuffer()
-            SerialPort1.WriteLine("R500132" & Chr(81))
+            SerialPort1.WriteLine("R500132Q")
             ' ReadLine waits for a complete line. If the port's read timeout runs out, it raises
             ' an error that goes to Label1.
             Comm_Str = SerialPort1.ReadLine()
 
             ' The same request is sent twice and the block repeats until two consecutive replies
             ' are identical, so a reply that differs between reads is never decoded.
-            SerialPort1.WriteLine("R500132" & Chr(81))
+            SerialPort1.WriteLine("R500132Q")
             Comm_Str_1 = SerialPort1.ReadLine()
 
             If Comm_Str <> Comm_Str_1 Then GoTo ComPortStatus0
@@ -272,10 +272,10 @@ ComPortStatus1:
             ' left over from the first exchange.
             SerialPort1.DiscardInBuffer()
             SerialPort1.DiscardOutBuffer()
-            SerialPort1.WriteLine("R3C0182" & Chr(81))
+            SerialPort1.WriteLine("R3C0182Q")
             Comm_Str = SerialPort1.ReadLine()
 
-            SerialPort1.WriteLine("R3C0182" & Chr(81))
+            SerialPort1.WriteLine("R3C0182Q")
             Comm_Str_1 = SerialPort1.ReadLine()
 
             ' This is the same double-read check as for the first request. When the loop exits,

@@ -5,14 +5,14 @@ Partial Public Class Aqua1
         TabControl1_Click(sender, e)
     End Sub
 
-    Private Sub Aqua1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Aqua1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Button6 ends the program itself, or keeps the window open when the user cancels.
         If e.CloseReason <> CloseReason.ApplicationExitCall Then e.Cancel = True : Button6_Click(sender, e)
     End Sub
 
     Private Sub Aqua1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim Byte_data(20) As Boolean
+        Dim CFG(20) As Boolean
 
         On Error GoTo error_handler 'перехват ошибок
         Directory_name = Application.StartupPath 'сохранение директории в  переменной
@@ -24,7 +24,7 @@ Partial Public Class Aqua1
         'чтение настроек ProPerty
         For i As Byte = 1 To 12
 
-            FileGet(1, Byte_data(i))
+            FileGet(1, CFG(i))
 
         Next
 
@@ -35,10 +35,10 @@ Partial Public Class Aqua1
         ' error_handler, which skips the tray setup.
         Timer5.Interval = NumericUpDown8.Value * 1000
 
-        If Byte_data(2) Then Timer4.Enabled = True
+        If CFG(2) Then Timer4.Enabled = True
 
         ' Flag 11 starts the program minimised to the tray.
-        If Byte_data(11) Then
+        If CFG(11) Then
 
             Me.WindowState = FormWindowState.Minimized
             NotifyIcon1.Visible = True
@@ -148,7 +148,7 @@ resync:
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        Dim Byte_data(20) As Boolean
+        Dim CFG(20) As Boolean
 
         On Error GoTo error_handler 'перехват ошибок
 
@@ -157,7 +157,7 @@ resync:
 
         For i As Byte = 1 To 12
 
-            FileGet(1, Byte_data(i))
+            FileGet(1, CFG(i))
 
         Next
 
@@ -167,7 +167,7 @@ resync:
         If NotifyIcon1.Visible = False Then
 
             ' Flag 1 clear means ask first. Cancel leaves before the file is written.
-            If SerialPort1.IsOpen = True And Byte_data(1) = False Then
+            If SerialPort1.IsOpen = True And CFG(1) = False Then
 
                 Dim resp As System.Windows.Forms.DialogResult
 
@@ -196,7 +196,7 @@ resync:
             End If
 
             ' The branch above closes the port, so at most one branch sends EQ.
-            If SerialPort1.IsOpen = True And Byte_data(1) = True Then
+            If SerialPort1.IsOpen = True And CFG(1) = True Then
 
                 Timer3.Enabled = False
                 Timer5.Enabled = False
@@ -213,7 +213,7 @@ resync:
 
         For i As Byte = 1 To 12
 
-            FilePut(1, Byte_data(i))
+            FilePut(1, CFG(i))
 
         Next
 
